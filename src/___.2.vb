@@ -119,6 +119,7 @@ Public Class 第三關
 
         If Me.Controls("P" & X.ToString()).Tag = 2 Then
             Me.Controls("P" & X.ToString()).BackgroundImage = My.Resources.貓耳蘿莉
+            Me.Controls("P" & X.ToString).Enabled = False
             正確牌 = 正確牌 + 1
             ' Finding all 8 targets in round one moves 第二次 to 1 and locks the grid until 下一關 is
             ' clicked.
