@@ -79,11 +79,15 @@ Public Class GameTests
         Next
     End Sub
 
-    Private Function WonLevelOne() As Game.第一關
+    Private Function CoveredLevelOne() As Game.第一關
         Forms.主頁.Visible = True
         Forms.主頁.遊戲開始.PerformClick()
-        Dim level = Forms.第一關
-        Tick(level.蓋牌)
+        Tick(Forms.第一關.蓋牌)
+        Return Forms.第一關
+    End Function
+
+    Private Function WonLevelOne() As Game.第一關
+        Dim level = CoveredLevelOne()
         ClickTargets(level)
         Return level
     End Function
@@ -130,10 +134,7 @@ Public Class GameTests
 
     <Test>
     Public Sub WrongCardEndsTheGameAndRetryDealsAgain()
-        Forms.主頁.Visible = True
-        Forms.主頁.遊戲開始.PerformClick()
-        Dim level = Forms.第一關
-        Tick(level.蓋牌)
+        Dim level = CoveredLevelOne()
         Dim plain = Cards(level).Find(Function(c) CInt(c.Tag) = 1)
         Click(plain)
         Assert.AreEqual(Game.My.Resources.a2.GetPixel(0, 0), Face(plain))
@@ -184,8 +185,8 @@ Public Class GameTests
 
     <Test>
     Public Sub FoundCardCountsOnce()
-        Dim forms As Form() = {Me.Forms.第一關, Me.Forms.第二關, Me.Forms.第三關}
-        For Each level In forms
+        Dim levels As Form() = {Forms.第一關, Forms.第二關, Forms.第三關}
+        For Each level In levels
             level.Visible = True
             Dim cover = CType(level.GetType().GetProperty("蓋牌", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(level), Timer)
             Tick(cover)
@@ -199,10 +200,7 @@ Public Class GameTests
 
     <Test>
     Public Sub CountdownRunningOutEndsLevelOne()
-        Forms.主頁.Visible = True
-        Forms.主頁.遊戲開始.PerformClick()
-        Dim level = Forms.第一關
-        Tick(level.蓋牌)
+        Dim level = CoveredLevelOne()
         Click(Targets(level)(0))
         For i = 1 To 3
             Tick(level.計時)
