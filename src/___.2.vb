@@ -259,6 +259,7 @@ Public Class 第三關
         Dim Max
         OVER.Visible = False
         再玩一次.Visible = False
+        下一關.Visible = False
         If 第二次 = 0 Then
             秒數.Text = 12
         ElseIf 第二次 = 1 Then

@@ -271,6 +271,7 @@ Public Class 第二關
 
         OVER.Visible = False
         再玩一次.Visible = False
+        下一關.Visible = False
 
         If 第二次 = 0 Then
             秒數.Text = 6
