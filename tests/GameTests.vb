@@ -181,6 +181,8 @@ Public Class GameTests
         Assert.IsFalse(level.下一關.Visible)
         Assert.IsFalse(level.OVER.Visible)
         Assert.IsTrue(Cards(level).TrueForAll(Function(c) Not c.Enabled))
+        ' 結束 stays for the player to end the game with.
+        Assert.IsTrue(level.結束.Visible AndAlso level.結束.Enabled)
     End Sub
 
     <Test>
