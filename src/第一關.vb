@@ -93,41 +93,32 @@ Public Class 第一關
 
 
     Private Sub P1_Click(sender As System.Object, e As System.EventArgs) Handles P1.Click
-        Dim x As Integer = 1
-        判斷牌(x)
+        判斷牌(1)
     End Sub
 
     Private Sub P2_Click(sender As System.Object, e As System.EventArgs) Handles P2.Click
-        Dim x As Integer = 2
-        判斷牌(x)
+        判斷牌(2)
     End Sub
     Private Sub P3_Click(sender As System.Object, e As System.EventArgs) Handles P3.Click
-        Dim x As Integer = 3
-        判斷牌(x)
+        判斷牌(3)
     End Sub
     Private Sub P4_Click(sender As System.Object, e As System.EventArgs) Handles P4.Click
-        Dim x As Integer = 4
-        判斷牌(x)
+        判斷牌(4)
     End Sub
     Private Sub P5_Click(sender As System.Object, e As System.EventArgs) Handles P5.Click
-        Dim x As Integer = 5
-        判斷牌(x)
+        判斷牌(5)
     End Sub
     Private Sub P6_Click(sender As System.Object, e As System.EventArgs) Handles P6.Click
-        Dim x As Integer = 6
-        判斷牌(x)
+        判斷牌(6)
     End Sub
     Private Sub P7_Click(sender As System.Object, e As System.EventArgs) Handles P7.Click
-        Dim x As Integer = 7
-        判斷牌(x)
+        判斷牌(7)
     End Sub
     Private Sub P8_Click(sender As System.Object, e As System.EventArgs) Handles P8.Click
-        Dim x As Integer = 8
-        判斷牌(x)
+        判斷牌(8)
     End Sub
     Private Sub P9_Click(sender As System.Object, e As System.EventArgs) Handles P9.Click
-        Dim x As Integer = 9
-        判斷牌(x)
+        判斷牌(9)
     End Sub
     Private Sub 判斷牌(ByVal X)
         ' Tag 1 is a wrong pick; 停止 ends the round about 50 ms later.

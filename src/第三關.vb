@@ -146,104 +146,79 @@ Public Class 第三關
     End Sub
 
     Private Sub P1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P1.Click
-        Dim X = 1
-        判斷牌(X)
+        判斷牌(1)
     End Sub
     Private Sub P2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P2.Click
-        Dim X = 2
-        判斷牌(X)
+        判斷牌(2)
     End Sub
     Private Sub P3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P3.Click
-        Dim X = 3
-        判斷牌(X)
+        判斷牌(3)
     End Sub
     Private Sub P4_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P4.Click
-        Dim X = 4
-        判斷牌(X)
+        判斷牌(4)
     End Sub
     Private Sub P5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P5.Click
-        Dim X = 5
-        判斷牌(X)
+        判斷牌(5)
     End Sub
     Private Sub P6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P6.Click
-        Dim X = 6
-        判斷牌(X)
+        判斷牌(6)
     End Sub
     Private Sub P7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P7.Click
-        Dim X = 7
-        判斷牌(X)
+        判斷牌(7)
     End Sub
     Private Sub P8_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P8.Click
-        Dim X = 8
-        判斷牌(X)
+        判斷牌(8)
     End Sub
     Private Sub P9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P9.Click
-        Dim X = 9
-        判斷牌(X)
+        判斷牌(9)
     End Sub
     Private Sub P10_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P10.Click
-        Dim X = 10
-        判斷牌(X)
+        判斷牌(10)
     End Sub
     Private Sub P11_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P11.Click
-        Dim X = 11
-        判斷牌(X)
+        判斷牌(11)
     End Sub
     Private Sub P12_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P12.Click
-        Dim X = 12
-        判斷牌(X)
+        判斷牌(12)
     End Sub
     Private Sub P13_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P13.Click
-        Dim X = 13
-        判斷牌(X)
+        判斷牌(13)
     End Sub
     Private Sub P14_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P14.Click
-        Dim X = 14
-        判斷牌(X)
+        判斷牌(14)
     End Sub
     Private Sub P15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P15.Click
-        Dim X = 15
-        判斷牌(X)
+        判斷牌(15)
     End Sub
     Private Sub P16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P16.Click
-        Dim X = 16
-        判斷牌(X)
+        判斷牌(16)
     End Sub
     Private Sub P17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P17.Click
-        Dim X = 17
-        判斷牌(X)
+        判斷牌(17)
     End Sub
     Private Sub P18_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P18.Click
-        Dim X = 18
-        判斷牌(X)
+        判斷牌(18)
     End Sub
     Private Sub P19_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P19.Click
-        Dim X = 19
-        判斷牌(X)
+        判斷牌(19)
     End Sub
     Private Sub P20_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P20.Click
-        Dim X = 20
-        判斷牌(X)
+        判斷牌(20)
     End Sub
     Private Sub P21_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P21.Click
-        Dim X = 21
-        判斷牌(X)
+        判斷牌(21)
     End Sub
     Private Sub P22_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P22.Click
-        Dim X = 22
-        判斷牌(X)
+        判斷牌(22)
     End Sub
     Private Sub P23_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P23.Click
-        Dim X = 23
-        判斷牌(X)
+        判斷牌(23)
     End Sub
     Private Sub P24_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P24.Click
-        Dim X = 24
-        判斷牌(X)
+        判斷牌(24)
     End Sub
     Private Sub P25_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P25.Click
-        Dim X = 25
-        判斷牌(X)
+        判斷牌(25)
     End Sub
 
     Private Sub 再玩一次_Click(ByVal sender As Object, ByVal e As EventArgs) Handles 再玩一次.Click

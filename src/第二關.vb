@@ -148,116 +148,69 @@ Public Class 第二關
     End Sub
 
     Private Sub P1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P1.Click
-        Dim ddd As Integer
-        ddd = 1
-
-        判斷牌(ddd)
+        判斷牌(1)
     End Sub
 
     Private Sub P2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P2.Click
-        Dim ddd As Integer
-        ddd = 2
-
-        判斷牌(ddd)
+        判斷牌(2)
 
     End Sub
 
     Private Sub P3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P3.Click
-        Dim ddd As Integer
-        ddd = 3
-
-        判斷牌(ddd)
+        判斷牌(3)
     End Sub
 
     Private Sub P4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P4.Click
-        Dim ddd As Integer
-        ddd = 4
-
-        判斷牌(ddd)
+        判斷牌(4)
     End Sub
 
     Private Sub P5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P5.Click
-        Dim ddd As Integer
-        ddd = 5
-        判斷牌(ddd)
+        判斷牌(5)
     End Sub
 
     Private Sub P6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P6.Click
-        Dim ddd As Integer
-        ddd = 6
-
-        判斷牌(ddd)
+        判斷牌(6)
 
     End Sub
 
     Private Sub P7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P7.Click
-        Dim ddd As Integer
-        ddd = 7
-
-        判斷牌(ddd)
+        判斷牌(7)
     End Sub
 
     Private Sub P8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P8.Click
-        Dim ddd As Integer
-        ddd = 8
-
-        判斷牌(ddd)
+        判斷牌(8)
     End Sub
 
     Private Sub P9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P9.Click
-        Dim ddd As Integer
-        ddd = 9
-
-        判斷牌(ddd)
+        判斷牌(9)
     End Sub
 
     Private Sub P10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P10.Click
-        Dim ddd As Integer
-        ddd = 10
-
-        判斷牌(ddd)
+        判斷牌(10)
     End Sub
 
     Private Sub P11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P11.Click
-        Dim ddd As Integer
-        ddd = 11
-
-        判斷牌(ddd)
+        判斷牌(11)
     End Sub
 
     Private Sub P12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P12.Click
-        Dim ddd As Integer
-        ddd = 12
-
-        判斷牌(ddd)
+        判斷牌(12)
     End Sub
 
     Private Sub P13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P13.Click
-        Dim ddd As Integer
-        ddd = 13
-
-        判斷牌(ddd)
+        判斷牌(13)
     End Sub
 
     Private Sub P14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P14.Click
-        Dim ddd As Integer
-        ddd = 14
-
-        判斷牌(ddd)
+        判斷牌(14)
     End Sub
 
     Private Sub P15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P15.Click
-        Dim ddd As Integer
-        ddd = 15
-
-        判斷牌(ddd)
+        判斷牌(15)
     End Sub
 
     Private Sub P16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P16.Click
-        Dim ddd As Integer
-        ddd = 16
-
-        判斷牌(ddd)
+        判斷牌(16)
     End Sub
 
     Private Sub 再玩一次_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 再玩一次.Click
