@@ -21,7 +21,7 @@ Public Class 第三關
         ' A roll that lands on an already-picked card is rolled again.
         Do While AllMyNumber < 9
             ' Int(Rnd()*25) gives 0 to 24, so adding 1 gives a card number from 1 to 25.
-            MyNumber = CInt(Int(Rnd() * 25) + 1)
+            MyNumber = Int(Rnd() * 25) + 1
             If Controls("P" & MyNumber.ToString()).Tag = 1 Then
                 Controls("P" & MyNumber.ToString()).Tag = 2
                 AllMyNumber += 1
@@ -29,7 +29,7 @@ Public Class 第三關
         Loop
 
         For AllMyNumber = 1 To 25
-            MyNumber = CInt(Controls("P" & AllMyNumber.ToString()).Tag)
+            MyNumber = Controls("P" & AllMyNumber.ToString()).Tag
             ' Choose picks by the Tag value: 1 gives the plain picture a1, 2 gives the target
             ' picture.
             Controls("P" & AllMyNumber.ToString()).BackgroundImage = Choose(MyNumber, My.Resources.a1, My.Resources.貓耳蘿莉)
@@ -254,7 +254,7 @@ Public Class 第三關
         End If
         ' The loop picks Max - 1 targets, for example Max = 11 gives 10 target cards.
         Do While AllMyNumber < Max
-            MyNumber = CInt(Int(Rnd() * 25) + 1)
+            MyNumber = Int(Rnd() * 25) + 1
             If Controls("P" & MyNumber.ToString()).Tag = 1 Then
                 Controls("P" & MyNumber.ToString()).Tag = 2
                 AllMyNumber += 1
@@ -262,7 +262,7 @@ Public Class 第三關
         Loop
 
         For AllMyNumber = 1 To 25
-            MyNumber = CInt(Controls("P" & AllMyNumber.ToString()).Tag)
+            MyNumber = Controls("P" & AllMyNumber.ToString()).Tag
             Controls("P" & AllMyNumber.ToString()).BackgroundImage = Choose(MyNumber, My.Resources.a1, My.Resources.貓耳蘿莉)
         Next
 
