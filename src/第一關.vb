@@ -81,7 +81,7 @@ Public Class 第一關
 
     Private Sub 停止_Tick(sender As System.Object, e As System.EventArgs) Handles 停止.Tick
 
-        For x As Object = 1 To 9
+        For x As Integer = 1 To 9
             Me.Controls("P" & x.ToString()).Enabled = False
         Next
         OVER.Visible = True
@@ -137,7 +137,7 @@ Public Class 第一關
                 下一關.Visible = True
                 正確牌 = 0
                 ' On a win, every tile is locked so no later pick changes the result.
-                For i As Object = 1 To 9
+                For i As Integer = 1 To 9
                     Me.Controls("P" & i.ToString()).Enabled = False
                 Next
             End If
