@@ -16,23 +16,23 @@ Public Class 第二關
             Me.Controls("P" & i.ToString).Enabled = False
         Next i
 
-        Dim ddd As Integer
+        Dim MyNumber As Integer
         i = 1
         ' Draws until 6 distinct cards become targets; a draw that hits an existing target does
         ' not advance i.
         Do While i < 7
-            ddd = Int(Rnd() * 16) + 1
-            If Me.Controls("P" & ddd.ToString).Tag = 1 Then
-                Me.Controls("P" & ddd.ToString).Tag = 2
+            MyNumber = Int(Rnd() * 16) + 1
+            If Me.Controls("P" & MyNumber.ToString).Tag = 1 Then
+                Me.Controls("P" & MyNumber.ToString).Tag = 2
                 i = i + 1
             End If
         Loop
 
         For i = 1 To 16
-            ddd = Me.Controls("P" & i.ToString).Tag
+            MyNumber = Me.Controls("P" & i.ToString).Tag
             ' Choose maps Tag 1 to the plain image and Tag 2 to the target image, so Tag must stay
             ' 1 or 2.
-            Me.Controls("P" & i.ToString).BackgroundImage = Choose(ddd, My.Resources.a1, My.Resources.貓耳蘿莉)
+            Me.Controls("P" & i.ToString).BackgroundImage = Choose(MyNumber, My.Resources.a1, My.Resources.貓耳蘿莉)
         Next i
 
         下一關.Visible = False
@@ -219,7 +219,7 @@ Public Class 第二關
 
     Private Sub 再玩一次副程式()
         Dim Max
-        Dim ddd As Integer
+        Dim MyNumber As Integer
         Dim i As Integer
 
         OVER.Visible = False
@@ -239,7 +239,6 @@ Public Class 第二關
             Me.Controls("P" & i.ToString).Enabled = False
         Next i
 
-        Dim ccc As Integer
         i = 1
         ' Max is one above the target count, so there are 6 targets in the first round and 8 in
         ' the second.
@@ -249,16 +248,16 @@ Public Class 第二關
             Max = 9
         End If
         Do While i < Max
-            ccc = Int(Rnd() * 16) + 1
-            If Me.Controls("P" & ccc.ToString).Tag = 1 Then
-                Me.Controls("P" & ccc.ToString).Tag = 2
+            MyNumber = Int(Rnd() * 16) + 1
+            If Me.Controls("P" & MyNumber.ToString).Tag = 1 Then
+                Me.Controls("P" & MyNumber.ToString).Tag = 2
                 i = i + 1
             End If
         Loop
 
         For i = 1 To 16
-            ddd = Me.Controls("P" & i.ToString).Tag
-            Me.Controls("P" & i.ToString).BackgroundImage = Choose(ddd, My.Resources.a1, My.Resources.貓耳蘿莉)
+            MyNumber = Me.Controls("P" & i.ToString).Tag
+            Me.Controls("P" & i.ToString).BackgroundImage = Choose(MyNumber, My.Resources.a1, My.Resources.貓耳蘿莉)
         Next i
 
         蓋牌.Start()
